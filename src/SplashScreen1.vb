@@ -1,0 +1,12 @@
+Public NotInheritable Class SplashScreen1
+
+    Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            ' Any exception from frmbypass.Show is swallowed, so the splash screen still loads.
+            frmbypass.Show()
+        Catch
+
+        End Try
+
+    End Sub
+End Class
