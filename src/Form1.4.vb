@@ -77,6 +77,32 @@ Partial Public Class Form1
     Private Sub ToolStripButtonNeu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonNeu.Click 'Kopiert zur Button
         neu()
     End Sub
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        neu()
+    End Sub
+    Private Sub NeuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuToolStripMenuItem.Click
+        neu()
+    End Sub
+    Private Sub ÖffnenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖffnenToolStripMenuItem.Click
+        öffnen()
+    End Sub
+    Private Sub SpeichernUnterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem.Click
+        speichern()
+    End Sub
+    Private Sub ToolStripButtonSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonSpeichern.Click
+        speichern()
+    End Sub
+    Private Sub SpeichernUnterToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem1.Click
+        speichernunter()
+    End Sub
+    ''' <summary>
+    ''' The tab pages show derived figures; they are brought up to date when a tab is clicked.
+    ''' </summary>
+    Private Sub TabC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabC.Click
+        hinzurechnungA()
+        Kürzen()
+        zerlegung()
+    End Sub
     Private Sub Berechnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Berechnen.Click
         Try
             GroupBox1.Select()

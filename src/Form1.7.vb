@@ -39,7 +39,7 @@ Partial Public Class Form1
         fgZ.Cols(2).TextAlign = TextAlignEnum.RightCenter
     End Sub
 
-    Private Sub Export_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Export_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Export.Click
         Try
 
             Dim zeile As Integer = 1
@@ -90,7 +90,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripExcel.Click
         Try
 
             Druckformatierung()
@@ -136,7 +136,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub HilfeToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HilfeToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HilfeToolStripMenuItem.Click
         ' The simulated F1 reaches whatever control has focus. True waits until the key is
         ' processed.
         My.Computer.Keyboard.SendKeys("{F1}", True)

@@ -180,6 +180,7 @@ Partial Public Class Form1
     ''' Typed as Object, so the compiler does not check what is stored here or how it is used.
     ''' </summary>
     Dim reply As Object
+    Dim prompt As String
 
     ''' <summary>
     ''' InitializeComponent must run first. Until it does, every control field above is Nothing and
