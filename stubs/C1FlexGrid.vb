@@ -131,8 +131,31 @@ Namespace C1.Win.C1FlexGrid
 
     Public Class GridPrinter
         Public ReadOnly Property PrintDocument As New PrintDocument
-        Public ReadOnly Property PrintPreviewDialog As New PrintPreviewDialog
+        Public ReadOnly Property PrintPreviewDialog As New GridPrintPreviewDialog
         Public Property HeaderFont As Font
+    End Class
+
+    ' The preview's print button prints the document to the default printer; Mono's own
+    ' PrintPreviewDialog leaves that button without work, so its tool bar's first button is joined here.
+    Public Class GridPrintPreviewDialog
+        Inherits PrintPreviewDialog
+
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            MyBase.OnLoad(e)
+            For Each bar As ToolBar In Controls.OfType(Of ToolBar)()
+                RemoveHandler bar.ButtonClick, AddressOf PrintButtonClick
+                AddHandler bar.ButtonClick, AddressOf PrintButtonClick
+            Next
+        End Sub
+
+        Private Sub PrintButtonClick(ByVal sender As Object, ByVal e As ToolBarButtonClickEventArgs)
+            If DirectCast(sender, ToolBar).Buttons.IndexOf(e.Button) <> 0 Then Return
+            ' The preview leaves its own controller on the document; printing goes to the printer.
+            Dim previewing As PrintController = Document.PrintController
+            Document.PrintController = New StandardPrintController
+            Document.Print()
+            Document.PrintController = previewing
+        End Sub
     End Class
 
     Public Class C1FlexGrid
@@ -147,6 +170,7 @@ Namespace C1.Win.C1FlexGrid
         Private _printParameters As GridPrinter
         Private printHeader, printFooter As String
         Private printRow As Integer
+        Private Const PointsPerPixel As Single = 0.75F
 
         Public Sub New()
             DoubleBuffered = True
@@ -213,17 +237,18 @@ Namespace C1.Win.C1FlexGrid
         End Sub
 
         ' Draws the visible rows from firstRow on while they fit above bottom (at least one),
-        ' and returns the index of the first row not drawn.
+        ' and returns the index of the first row not drawn. On paper, sizes are in points.
         Private Function DrawRows(ByVal g As Graphics, ByVal left As Single, ByVal top As Single, ByVal firstRow As Integer, ByVal bottom As Single, ByVal onScreen As Boolean) As Integer
+            Dim scale As Single = If(onScreen, 1.0F, PointsPerPixel)
             Dim y As Single = top
             Dim r As Integer = firstRow
             While r < Rows.Count
-                Dim h As Integer = Rows(r).Height
+                Dim h As Single = Rows(r).Height * scale
                 If h > 0 Then
                     If y + h > bottom AndAlso y > top Then Exit While
                     Dim x As Single = left
                     For c As Integer = 0 To Cols.Count - 1
-                        Dim w As Integer = Cols(c).Width
+                        Dim w As Single = Cols(c).Width * scale
                         If w <= 0 Then Continue For
                         Dim cell As New RectangleF(x, y, w, h)
                         If onScreen AndAlso (r < Rows.Fixed OrElse c < Cols.Fixed) Then
@@ -339,8 +364,10 @@ Namespace C1.Win.C1FlexGrid
         End Sub
 
         Private Sub PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
+            ' Points throughout: Mono's printer graphics place text in points whatever the unit.
             Dim g As Graphics = e.Graphics
-            Dim m As Rectangle = e.MarginBounds
+            g.PageUnit = GraphicsUnit.Point
+            Dim m As New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
             Dim headerFont As Font = If(PrintParameters.HeaderFont, Font)
             g.DrawString(printHeader, headerFont, Brushes.Black, m.Left, m.Top)
             Dim footerHeight As Single = g.MeasureString(If(printFooter, ""), Font).Height
