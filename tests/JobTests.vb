@@ -15,7 +15,7 @@ Public Class JobTests
             Assert.Equal("Personenunternehmen", form.combo2.Text)
             Assert.Equal("Doppelte Buchführung", form.combo3.Text)
             Assert.Equal("Divisormethode", form.combo4.Text)
-            Assert.Equal(0.0, form.Jahresüberschuss.Value)
+            Assert.Equal(Of Object)(0.0, form.Jahresüberschuss.Value)
         End Using
     End Sub
 
@@ -63,15 +63,15 @@ Public Class JobTests
 
                 form.NeuToolStripMenuItem.PerformClick()
                 Assert.Equal(1, form.combo2.SelectedIndex)
-                Assert.Equal(0.0, form.Jahresüberschuss.Value)
-                Assert.Equal(0.0, form.H1.Value)
+                Assert.Equal(Of Object)(0.0, form.Jahresüberschuss.Value)
+                Assert.Equal(Of Object)(0.0, form.H1.Value)
 
                 Answering(FileName(path), Sub() form.ÖffnenToolStripMenuItem.PerformClick())
                 Assert.Equal(0, form.combo2.SelectedIndex)
-                Assert.Equal(410.0, form.Hebesatz.Value)
-                Assert.Equal(1234.56, form.Jahresüberschuss.Value)
-                Assert.Equal(5000.0, form.H1.Value)
-                Assert.Equal(70000.0, form.AL2.Value)
+                Assert.Equal(Of Object)(410.0, form.Hebesatz.Value)
+                Assert.Equal(Of Object)(1234.56, form.Jahresüberschuss.Value)
+                Assert.Equal(Of Object)(5000.0, form.H1.Value)
+                Assert.Equal(Of Object)(70000.0, form.AL2.Value)
 
                 ' The case has its file now: Speichern writes it again without a dialog.
                 form.Hebesatz.Text = "420"
