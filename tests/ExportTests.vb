@@ -33,21 +33,32 @@ Public Class ExportTests
     <Fact>
     Sub PdfExportWritesTheResultWithTitleAndFooter()
         Dim path As String = TempFile(".pdf")
+        Dim longer As String = TempFile(".pdf")
         Try
             Using form = ShownForm()
                 Calculate(form, "400", "100000")
                 Answering(FileName(path), Sub() form.Export.PerformClick())
+                ' 98 visible rows: a new page after every 40th.
+                form.fg.Rows.Count = 100
+                Answering(FileName(longer), Sub() form.Export.PerformClick())
             End Using
-            Dim pdftotext As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & path & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim text As String = pdftotext.StandardOutput.ReadToEnd()
-            pdftotext.WaitForExit()
+            Dim text As String = PdfText(path)
             Assert.Contains("Gewerbesteuerrechner", text)
             Assert.Matches("Gewerbesteuer +" & System.Text.RegularExpressions.Regex.Escape(10570.0.ToString("###,##0.00")), text)
             Assert.Contains("© Syvibex-Soft GmbH", text)
+            Assert.Equal(3, PdfText(longer).Split(ControlChars.FormFeed).Length - 1)
         Finally
             IO.File.Delete(path)
+            IO.File.Delete(longer)
         End Try
     End Sub
+
+    Private Function PdfText(ByVal path As String) As String
+        Dim pdftotext As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & path & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text As String = pdftotext.StandardOutput.ReadToEnd()
+        pdftotext.WaitForExit()
+        Return text
+    End Function
 
     <Fact>
     Sub ExcelExportWritesTheResultWithPageHeaderAndFooter()
