@@ -9,6 +9,7 @@ Public Class JobTests
             splash.Show()
             Assert.Contains(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Gewerbesteuer.frmbypass)
         End Using
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Gewerbesteuer.frmbypass)
         Using form = ShownForm()
             Assert.Equal("Gewerbesteuerrechner - Syvibex-Soft", form.Text)
             Assert.Equal("2016", form.Combo1.Text)
