@@ -15,13 +15,26 @@ Public Class FormRuleTests
     End Sub
 
     <Fact>
-    Sub RückgängigRemovesTheLastCharacterOfTheFocusedField()
+    Sub BearbeitenCopiesPastesCutsAndUndoesInTheFocusedField()
         Using form = ShownForm()
             form.Jahresüberschuss.Focus()
-            form.Jahresüberschuss.Text = "12345"
+            form.Jahresüberschuss.Text = "98765"
+            form.KopierenToolStripMenuItem.PerformClick()
+            form.Hebesatz.Focus()
+            form.EinfügenToolStripMenuItem.PerformClick()
+            Application.DoEvents()
+            Assert.Equal("98765", form.Hebesatz.Text)
+
+            form.AusschneidenToolStripMenuItem.PerformClick()
+            Assert.Equal("", form.Hebesatz.Text)
+            form.Jahresüberschuss.Focus()
+            form.Jahresüberschuss.Text = "5"
+            form.EinfügenToolStripMenuItem.PerformClick()
+            Assert.Equal("98765", form.Jahresüberschuss.Text)
+
             form.RückgängigToolStripMenuItem.PerformClick()
             Application.DoEvents()
-            Assert.Equal("1234", form.Jahresüberschuss.Text)
+            Assert.Equal("9876", form.Jahresüberschuss.Text)
         End Using
     End Sub
 

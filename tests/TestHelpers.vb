@@ -1,26 +1,13 @@
-Imports System.Runtime.InteropServices
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Drives the program's own window as a user would: a shown Form1, and the modal dialogs that
 ' its commands open, answered from the test.
 Module TestHelpers
 
-    <DllImport("libX11")> Private Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
-    End Function
-    <DllImport("libX11")> Private Function XSetInputFocus(ByVal display As IntPtr, ByVal window As IntPtr, ByVal revertTo As Integer, ByVal time As IntPtr) As Integer
-    End Function
-    <DllImport("libX11")> Private Function XCloseDisplay(ByVal display As IntPtr) As Integer
-    End Function
-
-    ' A shown Form1 that has the keyboard, as if the user had clicked into it (Xvfb has no
-    ' window manager to give it).
+    ' A shown Form1, as the README's headless start shows it: no window manager activates it.
     Function ShownForm() As Gewerbesteuer.Form1
         Dim form As New Gewerbesteuer.Form1
         form.Show()
-        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
-        XSetInputFocus(display, form.Handle, 2, IntPtr.Zero)
-        XCloseDisplay(display)
-        Threading.Thread.Sleep(100)
         Application.DoEvents()
         Return form
     End Function

@@ -10,7 +10,7 @@ Namespace My
 
     Friend Class MonoKeyboard
         Public Sub SendKeys(ByVal keys As String, ByVal wait As Boolean)
-            Dim focused As Control = Form.ActiveForm?.ActiveControl
+            Dim focused As Control = Global.Gewerbesteuer.SendKeys.Focused()
             If keys = "{F1}" AndAlso focused IsNot Nothing Then
                 GetType(Control).GetMethod("OnHelpRequested", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(focused, {New HelpEventArgs(Control.MousePosition)})
             ElseIf wait Then
