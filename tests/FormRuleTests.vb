@@ -22,7 +22,6 @@ Public Class FormRuleTests
             form.KopierenToolStripMenuItem.PerformClick()
             form.Hebesatz.Focus()
             form.EinfügenToolStripMenuItem.PerformClick()
-            Application.DoEvents()
             Assert.Equal("98765", form.Hebesatz.Text)
 
             form.AusschneidenToolStripMenuItem.PerformClick()
