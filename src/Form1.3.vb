@@ -212,7 +212,7 @@ Partial Public Class Form1
             AL6.Value = 0
             VZ6.Value = 0
             Hebsatzzerlegung.Value = 0
-            K5E.Value = 0
+            K5.Value = 0
 
             K9.Value = 0
             K10.Value = 0

@@ -448,8 +448,8 @@ Partial Public Class Form1
             'Gewerbesteuerbefreiung durch Öffnungsklausel aufgehoben
             Label53.Enabled = True
             K5.ReadOnly = False
-            Label7.Enabled = True
-            combo4.Enabled = True
+            Label7.Enabled = combo3.SelectedIndex = 0
+            combo4.Enabled = combo3.SelectedIndex = 0
         Else
             Label20.Text = "Zinsaufwand"
             Fak1.Text = "100 %"
@@ -498,8 +498,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Index 0 enables GewSt3 and combo4; any other index disables both and resets combo4 to 0. The
-    ''' year handler also sets combo4.Enabled, so whichever of the two handlers ran last decides its
-    ''' state.
+    ''' year handler also sets combo4.Enabled, enabling it before 2008 only at index 0, so from 2008
+    ''' whichever of the two handlers ran last decides its state.
     ''' </summary>
     Private Sub combo3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles combo3.SelectedIndexChanged
         If combo3.SelectedIndex = 0 Then

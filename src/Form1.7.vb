@@ -73,6 +73,7 @@ Partial Public Class Form1
             pdf.Save(0)
             Me.Cursor = Cursors.Default
         Catch ex As System.Exception
+            Me.Cursor = Cursors.Default
             MsgBox("Fehler: " & ex.Message)
         End Try
     End Sub
@@ -119,10 +120,10 @@ Partial Public Class Form1
         Try
             Dim strdatei As String
             strdatei = My.Application.Info.DirectoryPath & "\Impressum.chm"
-            ' Opens the help file through the shell. Failures are swallowed with no message.
+            ' Opens the help file through the shell.
             System.Diagnostics.Process.Start(strdatei)
-        Catch
-
+        Catch ex As System.Exception
+            MsgBox("Fehler: " & ex.Message)
         End Try
     End Sub
 

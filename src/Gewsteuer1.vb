@@ -4,7 +4,7 @@ Module Gewsteuer1
     (ByVal Veranljahr As Integer, ByVal EURO As Integer, ByVal Einko As String, _
     ByVal HSatz As String, ByVal Gesellschaftsform As Integer, _
     ByRef Gewerbsteuer As Double, ByRef Gewverlustvortrag As Double, _
-    ByRef Meßbetrag As Double, ByVal Gewerbeertrag As Double, _
+    ByRef Meßbetrag As Double, ByRef Gewerbeertrag As Double, _
     ByVal Berechnungsmethode As Integer, ByVal EÜR As Integer, ByRef Nutzbarerverlustvortrag As Double)
        '0=Einguterschütz, 1 = Zurvereinfachung
        'Sachen eintragen und Ergebnisse ausgeben

@@ -58,6 +58,7 @@ Public Class JobTests
                 form.Jahresüberschuss.Text = "1234,56"
                 form.H1.Text = "5000"
                 form.AL2.Text = "70000"
+                form.K5.Text = "300"
                 Answering(FileName(path), Sub() form.SpeichernUnterToolStripMenuItem1.PerformClick())
                 Assert.True(IO.File.Exists(path))
                 Assert.EndsWith(path, form.Text)
@@ -66,6 +67,7 @@ Public Class JobTests
                 Assert.Equal(1, form.combo2.SelectedIndex)
                 Assert.Equal(Of Object)(0.0, form.Jahresüberschuss.Value)
                 Assert.Equal(Of Object)(0.0, form.H1.Value)
+                Assert.Equal(Of Object)(0.0, form.K5.Value)
 
                 Answering(FileName(path), Sub() form.ÖffnenToolStripMenuItem.PerformClick())
                 Assert.Equal(0, form.combo2.SelectedIndex)
@@ -73,6 +75,7 @@ Public Class JobTests
                 Assert.Equal(Of Object)(1234.56, form.Jahresüberschuss.Value)
                 Assert.Equal(Of Object)(5000.0, form.H1.Value)
                 Assert.Equal(Of Object)(70000.0, form.AL2.Value)
+                Assert.Equal(Of Object)(300.0, form.K5.Value)
 
                 ' The case has its file now: Speichern writes it again without a dialog.
                 form.Hebesatz.Text = "420"

@@ -2,20 +2,21 @@
 Public Class TaxRuleTests
 
     Private Function Tax(ByVal year As Integer, ByVal income As String, ByVal rechtsform As Integer, ByVal method As Integer, ByVal eür As Integer, Optional ByVal loss As Double = 0) As Double()
-        Dim steuer, messbetrag, nutzbar As Double
-        Gewerbesteuer.Gewsteuer1.Gewsteuer(year, 1, income, "400", rechtsform, steuer, loss, messbetrag, 0, method, eür, nutzbar)
-        Return {steuer, messbetrag, nutzbar}
+        Dim steuer, messbetrag, nutzbar, ertrag As Double
+        Gewerbesteuer.Gewsteuer1.Gewsteuer(year, 1, income, "400", rechtsform, steuer, loss, messbetrag, ertrag, method, eür, nutzbar)
+        Return {steuer, messbetrag, nutzbar, ertrag}
     End Function
 
     Private Sub AssertTax(ByVal expected As Double(), ByVal actual As Double())
-        For i As Integer = 0 To 2
+        For i As Integer = 0 To expected.Length - 1
             Assert.Equal(expected(i), actual(i), 6)
         Next
     End Sub
 
     <Fact>
     Sub From2008TheRateIsFlatWithTheAllowanceForPersonenunternehmen()
-        AssertTax({10570.0, 2642.5, 0.0}, Tax(2016, "100000", 2, 0, 0))
+        ' The trade income after the allowance comes back too.
+        AssertTax({10570.0, 2642.5, 0.0, 75500.0}, Tax(2016, "100000", 2, 0, 0))
         AssertTax({14000.0, 3500.0, 0.0}, Tax(2016, "100000", 1, 0, 0))
     End Sub
 
