@@ -892,9 +892,9 @@ Partial Class Form1
         Me.K10.MaxLength = 3
         Me.K10.Name = "K10"
         Me.K10.NumericInputKeys = CType(232, C1.Win.C1Input.NumericInputKeyFlags)
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
+        Me.InitializeGrunddaten()
+        Me.InitializeKürzungen()
+        Me.InitializeMenüs()
 
     End Sub
 

@@ -6,6 +6,7 @@ Imports System.Drawing.Color
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+#Region " Vom Designer generiert "
     'Wird vom Windows Form-Designer benötigt.
     Private components As System.ComponentModel.IContainer
 
@@ -148,6 +149,7 @@ Partial Public Class Form1
     Friend WithEvents C1XLBook1 As C1.C1Excel.C1XLBook
     Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
     Friend WithEvents HilfeToolStripMenuItem As ToolStripMenuItem
+#End Region
 
     ' Bearbeiten der Zeilen und Spalten des  DokumentenGrid 
     Dim fgZ As New C1.Win.C1FlexGrid.C1FlexGrid

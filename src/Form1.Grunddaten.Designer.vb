@@ -4,7 +4,7 @@ Partial Class Form1
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich. Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeGrunddaten()
         Me.K10.Size = New System.Drawing.Size(85, 21)
         Me.K10.TabIndex = 34
         Me.K10.Tag = Nothing
