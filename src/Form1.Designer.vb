@@ -356,14 +356,14 @@ Partial Class Form1
         'nabzBA
         '
         Me.nabzBA.DataType = GetType(Double)
-        Me.nabzBA.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.nabzBA.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.nabzBA.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.nabzBA.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.nabzBA.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.nabzBA.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.nabzBA.EmptyAsNull = True
         Me.nabzBA.ErrorInfo.ShowErrorMessage = False
         Me.nabzBA.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.nabzBA.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.nabzBA.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.nabzBA.Location = New System.Drawing.Point(318, 404)
         Me.nabzBA.MaxLength = 3
         Me.nabzBA.Name = "nabzBA"
@@ -378,14 +378,14 @@ Partial Class Form1
         'GewSt3
         '
         Me.GewSt3.DataType = GetType(Double)
-        Me.GewSt3.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt3.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt3.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.GewSt3.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt3.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt3.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.GewSt3.EmptyAsNull = True
         Me.GewSt3.ErrorInfo.ShowErrorMessage = False
         Me.GewSt3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GewSt3.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt3.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt3.Location = New System.Drawing.Point(318, 74)
         Me.GewSt3.MaxLength = 3
         Me.GewSt3.Name = "GewSt3"
@@ -399,14 +399,14 @@ Partial Class Form1
         'GewSt4
         '
         Me.GewSt4.DataType = GetType(Double)
-        Me.GewSt4.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt4.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt4.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.GewSt4.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt4.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt4.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.GewSt4.EmptyAsNull = True
         Me.GewSt4.ErrorInfo.ShowErrorMessage = False
         Me.GewSt4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GewSt4.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt4.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt4.Location = New System.Drawing.Point(318, 101)
         Me.GewSt4.MaxLength = 3
         Me.GewSt4.Name = "GewSt4"
@@ -420,14 +420,14 @@ Partial Class Form1
         'Gewst5
         '
         Me.Gewst5.DataType = GetType(Double)
-        Me.Gewst5.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Gewst5.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Gewst5.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.Gewst5.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Gewst5.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Gewst5.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.Gewst5.EmptyAsNull = True
         Me.Gewst5.ErrorInfo.ShowErrorMessage = False
         Me.Gewst5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Gewst5.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Gewst5.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Gewst5.Location = New System.Drawing.Point(318, 128)
         Me.Gewst5.MaxLength = 3
         Me.Gewst5.Name = "Gewst5"
@@ -441,14 +441,14 @@ Partial Class Form1
         'H9E
         '
         Me.H9E.DataType = GetType(Double)
-        Me.H9E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H9E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H9E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H9E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H9E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H9E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H9E.EmptyAsNull = True
         Me.H9E.ErrorInfo.ShowErrorMessage = False
         Me.H9E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H9E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H9E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H9E.Location = New System.Drawing.Point(255, 41)
         Me.H9E.MaxLength = 3
         Me.H9E.Name = "H9E"
@@ -462,14 +462,14 @@ Partial Class Form1
         'GewSt0
         '
         Me.GewSt0.DataType = GetType(Double)
-        Me.GewSt0.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt0.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt0.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.GewSt0.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt0.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt0.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.GewSt0.EmptyAsNull = True
         Me.GewSt0.ErrorInfo.ShowErrorMessage = False
         Me.GewSt0.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GewSt0.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt0.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt0.Location = New System.Drawing.Point(318, 20)
         Me.GewSt0.MaxLength = 3
         Me.GewSt0.Name = "GewSt0"
@@ -483,14 +483,14 @@ Partial Class Form1
         'GewSt1
         '
         Me.GewSt1.DataType = GetType(Double)
-        Me.GewSt1.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt1.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt1.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.GewSt1.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt1.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt1.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.GewSt1.EmptyAsNull = True
         Me.GewSt1.ErrorInfo.ShowErrorMessage = False
         Me.GewSt1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GewSt1.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewSt1.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewSt1.Location = New System.Drawing.Point(318, 47)
         Me.GewSt1.MaxLength = 3
         Me.GewSt1.Name = "GewSt1"
@@ -504,14 +504,14 @@ Partial Class Form1
         'Jahresüberschuss
         '
         Me.Jahresüberschuss.DataType = GetType(Double)
-        Me.Jahresüberschuss.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Jahresüberschuss.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Jahresüberschuss.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.Jahresüberschuss.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Jahresüberschuss.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Jahresüberschuss.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.Jahresüberschuss.EmptyAsNull = True
         Me.Jahresüberschuss.ErrorInfo.ShowErrorMessage = False
         Me.Jahresüberschuss.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Jahresüberschuss.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Jahresüberschuss.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Jahresüberschuss.Location = New System.Drawing.Point(318, 154)
         Me.Jahresüberschuss.MaxLength = 3
         Me.Jahresüberschuss.Name = "Jahresüberschuss"
@@ -524,14 +524,14 @@ Partial Class Form1
         'Soli
         '
         Me.Soli.DataType = GetType(Double)
-        Me.Soli.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Soli.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Soli.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.Soli.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Soli.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Soli.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.Soli.EmptyAsNull = True
         Me.Soli.ErrorInfo.ShowErrorMessage = False
         Me.Soli.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Soli.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Soli.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Soli.Location = New System.Drawing.Point(318, 377)
         Me.Soli.MaxLength = 3
         Me.Soli.Name = "Soli"
@@ -543,14 +543,14 @@ Partial Class Form1
         'Köst
         '
         Me.Köst.DataType = GetType(Double)
-        Me.Köst.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Köst.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Köst.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.Köst.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Köst.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Köst.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.Köst.EmptyAsNull = True
         Me.Köst.ErrorInfo.ShowErrorMessage = False
         Me.Köst.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Köst.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Köst.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Köst.Location = New System.Drawing.Point(318, 350)
         Me.Köst.MaxLength = 3
         Me.Köst.Name = "Köst"
@@ -564,14 +564,14 @@ Partial Class Form1
         'H6
         '
         Me.H6.DataType = GetType(Double)
-        Me.H6.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H6.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H6.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H6.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H6.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H6.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H6.EmptyAsNull = True
         Me.H6.ErrorInfo.ShowErrorMessage = False
         Me.H6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H6.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H6.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H6.Location = New System.Drawing.Point(295, 178)
         Me.H6.MaxLength = 3
         Me.H6.Name = "H6"
@@ -584,14 +584,14 @@ Partial Class Form1
         'H5
         '
         Me.H5.DataType = GetType(Double)
-        Me.H5.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H5.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H5.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H5.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H5.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H5.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H5.EmptyAsNull = True
         Me.H5.ErrorInfo.ShowErrorMessage = False
         Me.H5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H5.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H5.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H5.Location = New System.Drawing.Point(295, 151)
         Me.H5.MaxLength = 3
         Me.H5.Name = "H5"
@@ -606,14 +606,14 @@ Partial Class Form1
         'H4
         '
         Me.H4.DataType = GetType(Double)
-        Me.H4.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H4.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H4.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H4.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H4.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H4.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H4.EmptyAsNull = True
         Me.H4.ErrorInfo.ShowErrorMessage = False
         Me.H4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H4.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H4.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H4.Location = New System.Drawing.Point(295, 124)
         Me.H4.MaxLength = 3
         Me.H4.Name = "H4"
@@ -626,14 +626,14 @@ Partial Class Form1
         'K7E
         '
         Me.K7E.DataType = GetType(Double)
-        Me.K7E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K7E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K7E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.K7E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K7E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K7E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.K7E.EmptyAsNull = True
         Me.K7E.ErrorInfo.ShowErrorMessage = False
         Me.K7E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.K7E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K7E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K7E.Location = New System.Drawing.Point(388, 387)
         Me.K7E.MaxLength = 3
         Me.K7E.Name = "K7E"
@@ -646,15 +646,15 @@ Partial Class Form1
         'K5E
         '
         Me.K5E.DataType = GetType(Double)
-        Me.K5E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K5E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K5E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.K5E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K5E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K5E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.K5E.EmptyAsNull = True
         Me.K5E.Enabled = False
         Me.K5E.ErrorInfo.ShowErrorMessage = False
         Me.K5E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.K5E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K5E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K5E.Location = New System.Drawing.Point(388, 173)
         Me.K5E.MaxLength = 3
         Me.K5E.Name = "K5E"
@@ -670,14 +670,14 @@ Partial Class Form1
         'K4E
         '
         Me.K4E.DataType = GetType(Double)
-        Me.K4E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K4E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K4E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.K4E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K4E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K4E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.K4E.EmptyAsNull = True
         Me.K4E.ErrorInfo.ShowErrorMessage = False
         Me.K4E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.K4E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K4E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K4E.Location = New System.Drawing.Point(388, 146)
         Me.K4E.MaxLength = 3
         Me.K4E.Name = "K4E"
@@ -690,14 +690,14 @@ Partial Class Form1
         'VZ5
         '
         Me.VZ5.DataType = GetType(Double)
-        Me.VZ5.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.VZ5.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.VZ5.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.VZ5.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.VZ5.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.VZ5.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.VZ5.EmptyAsNull = True
         Me.VZ5.ErrorInfo.ShowErrorMessage = False
         Me.VZ5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VZ5.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.VZ5.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.VZ5.Location = New System.Drawing.Point(257, 151)
         Me.VZ5.MaxLength = 3
         Me.VZ5.Name = "VZ5"
@@ -712,14 +712,14 @@ Partial Class Form1
         'VZ4
         '
         Me.VZ4.DataType = GetType(Double)
-        Me.VZ4.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.VZ4.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.VZ4.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.VZ4.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.VZ4.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.VZ4.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.VZ4.EmptyAsNull = True
         Me.VZ4.ErrorInfo.ShowErrorMessage = False
         Me.VZ4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VZ4.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.VZ4.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.VZ4.Location = New System.Drawing.Point(257, 124)
         Me.VZ4.MaxLength = 3
         Me.VZ4.Name = "VZ4"
@@ -732,14 +732,14 @@ Partial Class Form1
         'AL5
         '
         Me.AL5.DataType = GetType(Double)
-        Me.AL5.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.AL5.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.AL5.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.AL5.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.AL5.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.AL5.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.AL5.EmptyAsNull = True
         Me.AL5.ErrorInfo.ShowErrorMessage = False
         Me.AL5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AL5.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.AL5.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.AL5.Location = New System.Drawing.Point(166, 151)
         Me.AL5.MaxLength = 3
         Me.AL5.Name = "AL5"
@@ -754,14 +754,14 @@ Partial Class Form1
         'AL4
         '
         Me.AL4.DataType = GetType(Double)
-        Me.AL4.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.AL4.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.AL4.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.AL4.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.AL4.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.AL4.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.AL4.EmptyAsNull = True
         Me.AL4.ErrorInfo.ShowErrorMessage = False
         Me.AL4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AL4.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.AL4.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.AL4.Location = New System.Drawing.Point(166, 124)
         Me.AL4.MaxLength = 3
         Me.AL4.Name = "AL4"
@@ -774,14 +774,14 @@ Partial Class Form1
         'HS5
         '
         Me.HS5.DataType = GetType(Double)
-        Me.HS5.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.HS5.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.HS5.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.HS5.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.HS5.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.HS5.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.HS5.EmptyAsNull = True
         Me.HS5.ErrorInfo.ShowErrorMessage = False
         Me.HS5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HS5.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.HS5.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.HS5.Location = New System.Drawing.Point(75, 151)
         Me.HS5.MaxLength = 3
         Me.HS5.Name = "HS5"
@@ -796,14 +796,14 @@ Partial Class Form1
         'HS4
         '
         Me.HS4.DataType = GetType(Double)
-        Me.HS4.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.HS4.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.HS4.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.HS4.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.HS4.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.HS4.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.HS4.EmptyAsNull = True
         Me.HS4.ErrorInfo.ShowErrorMessage = False
         Me.HS4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HS4.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.HS4.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.HS4.Location = New System.Drawing.Point(75, 124)
         Me.HS4.MaxLength = 3
         Me.HS4.Name = "HS4"
@@ -816,14 +816,14 @@ Partial Class Form1
         'K5
         '
         Me.K5.DataType = GetType(Double)
-        Me.K5.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K5.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K5.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.K5.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K5.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K5.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.K5.EmptyAsNull = True
         Me.K5.ErrorInfo.ShowErrorMessage = False
         Me.K5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.K5.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K5.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K5.Location = New System.Drawing.Point(297, 173)
         Me.K5.MaxLength = 3
         Me.K5.Name = "K5"
@@ -838,14 +838,14 @@ Partial Class Form1
         'stfrE
         '
         Me.stfrE.DataType = GetType(Double)
-        Me.stfrE.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.stfrE.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.stfrE.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.stfrE.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.stfrE.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.stfrE.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.stfrE.EmptyAsNull = True
         Me.stfrE.ErrorInfo.ShowErrorMessage = False
         Me.stfrE.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.stfrE.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.stfrE.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.stfrE.Location = New System.Drawing.Point(318, 431)
         Me.stfrE.MaxLength = 3
         Me.stfrE.Name = "stfrE"
@@ -858,14 +858,14 @@ Partial Class Form1
         'K9
         '
         Me.K9.DataType = GetType(Double)
-        Me.K9.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K9.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K9.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.K9.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K9.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K9.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.K9.EmptyAsNull = True
         Me.K9.ErrorInfo.ShowErrorMessage = False
         Me.K9.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.K9.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K9.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K9.Location = New System.Drawing.Point(291, 18)
         Me.K9.MaxLength = 3
         Me.K9.Name = "K9"
@@ -880,14 +880,14 @@ Partial Class Form1
         'K10
         '
         Me.K10.DataType = GetType(Double)
-        Me.K10.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K10.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K10.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.K10.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K10.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K10.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.K10.EmptyAsNull = True
         Me.K10.ErrorInfo.ShowErrorMessage = False
         Me.K10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.K10.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K10.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K10.Location = New System.Drawing.Point(291, 45)
         Me.K10.MaxLength = 3
         Me.K10.Name = "K10"

@@ -15,14 +15,14 @@ Partial Class Form1
         'K11
         '
         Me.K11.DataType = GetType(Double)
-        Me.K11.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K11.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K11.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.K11.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K11.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K11.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.K11.EmptyAsNull = True
         Me.K11.ErrorInfo.ShowErrorMessage = False
         Me.K11.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.K11.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.K11.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.K11.Location = New System.Drawing.Point(291, 71)
         Me.K11.MaxLength = 3
         Me.K11.Name = "K11"
@@ -234,14 +234,14 @@ Partial Class Form1
         'GewVerlustvortrag
         '
         Me.GewVerlustvortrag.DataType = GetType(Double)
-        Me.GewVerlustvortrag.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewVerlustvortrag.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewVerlustvortrag.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.GewVerlustvortrag.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewVerlustvortrag.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewVerlustvortrag.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.GewVerlustvortrag.EmptyAsNull = True
         Me.GewVerlustvortrag.ErrorInfo.ShowErrorMessage = False
         Me.GewVerlustvortrag.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GewVerlustvortrag.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewVerlustvortrag.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewVerlustvortrag.Location = New System.Drawing.Point(318, 485)
         Me.GewVerlustvortrag.MaxLength = 3
         Me.GewVerlustvortrag.Name = "GewVerlustvortrag"
@@ -254,14 +254,14 @@ Partial Class Form1
         'GewertragOrganschaft
         '
         Me.GewertragOrganschaft.DataType = GetType(Double)
-        Me.GewertragOrganschaft.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewertragOrganschaft.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewertragOrganschaft.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.GewertragOrganschaft.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewertragOrganschaft.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewertragOrganschaft.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.GewertragOrganschaft.EmptyAsNull = True
         Me.GewertragOrganschaft.ErrorInfo.ShowErrorMessage = False
         Me.GewertragOrganschaft.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GewertragOrganschaft.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.GewertragOrganschaft.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.GewertragOrganschaft.Location = New System.Drawing.Point(318, 458)
         Me.GewertragOrganschaft.MaxLength = 3
         Me.GewertragOrganschaft.Name = "GewertragOrganschaft"
@@ -317,14 +317,14 @@ Partial Class Form1
         'Hebesatz
         '
         Me.Hebesatz.DataType = GetType(Double)
-        Me.Hebesatz.DisplayFormat.FormatType = CType(3, C1.Win.C1Input.FormatTypeEnum)
+        Me.Hebesatz.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.GeneralNumber
         Me.Hebesatz.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.Hebesatz.EditFormat.FormatType = CType(3, C1.Win.C1Input.FormatTypeEnum)
+        Me.Hebesatz.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.GeneralNumber
         Me.Hebesatz.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.Hebesatz.EmptyAsNull = True
         Me.Hebesatz.ErrorInfo.ShowErrorMessage = False
         Me.Hebesatz.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Hebesatz.FormatType = CType(3, C1.Win.C1Input.FormatTypeEnum)
+        Me.Hebesatz.FormatType = C1.Win.C1Input.FormatTypeEnum.GeneralNumber
         Me.Hebesatz.Location = New System.Drawing.Point(318, 101)
         Me.Hebesatz.MaxLength = 3
         Me.Hebesatz.Name = "Hebesatz"
@@ -506,14 +506,14 @@ Partial Class Form1
         'H1
         '
         Me.H1.DataType = GetType(Double)
-        Me.H1.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H1.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H1.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H1.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H1.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H1.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H1.EmptyAsNull = True
         Me.H1.ErrorInfo.ShowErrorMessage = False
         Me.H1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H1.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H1.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H1.Location = New System.Drawing.Point(295, 43)
         Me.H1.MaxLength = 3
         Me.H1.Name = "H1"
@@ -525,15 +525,15 @@ Partial Class Form1
         'HinzuI
         '
         Me.HinzuI.DataType = GetType(Double)
-        Me.HinzuI.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.HinzuI.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.HinzuI.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.HinzuI.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.HinzuI.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.HinzuI.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.HinzuI.EmptyAsNull = True
         Me.HinzuI.Enabled = False
         Me.HinzuI.ErrorInfo.ShowErrorMessage = False
         Me.HinzuI.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HinzuI.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.HinzuI.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.HinzuI.Location = New System.Drawing.Point(431, 348)
         Me.HinzuI.MaxLength = 3
         Me.HinzuI.Name = "HinzuI"
@@ -556,15 +556,15 @@ Partial Class Form1
         'Zwi1
         '
         Me.Zwi1.DataType = GetType(Double)
-        Me.Zwi1.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Zwi1.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Zwi1.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.Zwi1.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Zwi1.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Zwi1.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.Zwi1.EmptyAsNull = True
         Me.Zwi1.Enabled = False
         Me.Zwi1.ErrorInfo.ShowErrorMessage = False
         Me.Zwi1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Zwi1.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Zwi1.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Zwi1.Location = New System.Drawing.Point(431, 321)
         Me.Zwi1.MaxLength = 3
         Me.Zwi1.Name = "Zwi1"
@@ -588,15 +588,15 @@ Partial Class Form1
         'Zinsfreibetrag
         '
         Me.Zinsfreibetrag.DataType = GetType(Double)
-        Me.Zinsfreibetrag.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Zinsfreibetrag.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Zinsfreibetrag.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.Zinsfreibetrag.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Zinsfreibetrag.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Zinsfreibetrag.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.Zinsfreibetrag.EmptyAsNull = True
         Me.Zinsfreibetrag.Enabled = False
         Me.Zinsfreibetrag.ErrorInfo.ShowErrorMessage = False
         Me.Zinsfreibetrag.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Zinsfreibetrag.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.Zinsfreibetrag.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.Zinsfreibetrag.Location = New System.Drawing.Point(431, 276)
         Me.Zinsfreibetrag.MaxLength = 3
         Me.Zinsfreibetrag.Name = "Zinsfreibetrag"
@@ -620,15 +620,15 @@ Partial Class Form1
         'SummeH1
         '
         Me.SummeH1.DataType = GetType(Double)
-        Me.SummeH1.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.SummeH1.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.SummeH1.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.SummeH1.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.SummeH1.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.SummeH1.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.SummeH1.EmptyAsNull = True
         Me.SummeH1.Enabled = False
         Me.SummeH1.ErrorInfo.ShowErrorMessage = False
         Me.SummeH1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SummeH1.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.SummeH1.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.SummeH1.Location = New System.Drawing.Point(431, 249)
         Me.SummeH1.MaxLength = 3
         Me.SummeH1.Name = "SummeH1"
@@ -651,15 +651,15 @@ Partial Class Form1
         'H7E
         '
         Me.H7E.DataType = GetType(Double)
-        Me.H7E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H7E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H7E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H7E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H7E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H7E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H7E.EmptyAsNull = True
         Me.H7E.Enabled = False
         Me.H7E.ErrorInfo.ShowErrorMessage = False
         Me.H7E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H7E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H7E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H7E.Location = New System.Drawing.Point(431, 204)
         Me.H7E.MaxLength = 3
         Me.H7E.Name = "H7E"
@@ -672,15 +672,15 @@ Partial Class Form1
         'H6E
         '
         Me.H6E.DataType = GetType(Double)
-        Me.H6E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H6E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H6E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H6E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H6E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H6E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H6E.EmptyAsNull = True
         Me.H6E.Enabled = False
         Me.H6E.ErrorInfo.ShowErrorMessage = False
         Me.H6E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H6E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H6E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H6E.Location = New System.Drawing.Point(431, 178)
         Me.H6E.MaxLength = 3
         Me.H6E.Name = "H6E"
@@ -693,15 +693,15 @@ Partial Class Form1
         'H5E
         '
         Me.H5E.DataType = GetType(Double)
-        Me.H5E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H5E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H5E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H5E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H5E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H5E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H5E.EmptyAsNull = True
         Me.H5E.Enabled = False
         Me.H5E.ErrorInfo.ShowErrorMessage = False
         Me.H5E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H5E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H5E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H5E.Location = New System.Drawing.Point(431, 151)
         Me.H5E.MaxLength = 3
         Me.H5E.Name = "H5E"
@@ -714,15 +714,15 @@ Partial Class Form1
         'H4E
         '
         Me.H4E.DataType = GetType(Double)
-        Me.H4E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H4E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H4E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H4E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H4E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H4E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H4E.EmptyAsNull = True
         Me.H4E.Enabled = False
         Me.H4E.ErrorInfo.ShowErrorMessage = False
         Me.H4E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H4E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H4E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H4E.Location = New System.Drawing.Point(431, 124)
         Me.H4E.MaxLength = 3
         Me.H4E.Name = "H4E"
@@ -735,15 +735,15 @@ Partial Class Form1
         'H3E
         '
         Me.H3E.DataType = GetType(Double)
-        Me.H3E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H3E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H3E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H3E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H3E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H3E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H3E.EmptyAsNull = True
         Me.H3E.Enabled = False
         Me.H3E.ErrorInfo.ShowErrorMessage = False
         Me.H3E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H3E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H3E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H3E.Location = New System.Drawing.Point(431, 97)
         Me.H3E.MaxLength = 3
         Me.H3E.Name = "H3E"
@@ -756,15 +756,15 @@ Partial Class Form1
         'H2E
         '
         Me.H2E.DataType = GetType(Double)
-        Me.H2E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H2E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H2E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H2E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H2E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H2E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H2E.EmptyAsNull = True
         Me.H2E.Enabled = False
         Me.H2E.ErrorInfo.ShowErrorMessage = False
         Me.H2E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H2E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H2E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H2E.Location = New System.Drawing.Point(431, 70)
         Me.H2E.MaxLength = 3
         Me.H2E.Name = "H2E"
@@ -777,15 +777,15 @@ Partial Class Form1
         'H1E
         '
         Me.H1E.DataType = GetType(Double)
-        Me.H1E.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H1E.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H1E.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H1E.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H1E.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H1E.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H1E.EmptyAsNull = True
         Me.H1E.Enabled = False
         Me.H1E.ErrorInfo.ShowErrorMessage = False
         Me.H1E.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H1E.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H1E.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H1E.Location = New System.Drawing.Point(431, 43)
         Me.H1E.MaxLength = 3
         Me.H1E.Name = "H1E"
@@ -886,14 +886,14 @@ Partial Class Form1
         'H7
         '
         Me.H7.DataType = GetType(Double)
-        Me.H7.DisplayFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H7.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H7.DisplayFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.H7.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H7.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H7.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)
         Me.H7.EmptyAsNull = True
         Me.H7.ErrorInfo.ShowErrorMessage = False
         Me.H7.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H7.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
+        Me.H7.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
         Me.H7.Location = New System.Drawing.Point(295, 204)
         Me.H7.MaxLength = 3
         Me.H7.Name = "H7"
