@@ -374,7 +374,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub p_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles p.Click
+    Private Sub ToolStripButtonDrucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDrucken.Click
         Druckformatierung()
         drucken()
     End Sub

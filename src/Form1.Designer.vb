@@ -191,7 +191,7 @@ Partial Class Form1
         Me.ToolStripButtonNeu = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButtonSpeichern = New System.Windows.Forms.ToolStripButton
         Me.Berechnen = New System.Windows.Forms.ToolStripButton
-        Me.p = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripButtonDrucken = New System.Windows.Forms.ToolStripButton
         Me.ToolStripExcel = New System.Windows.Forms.ToolStripButton
         Me.Export = New System.Windows.Forms.ToolStripButton
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip

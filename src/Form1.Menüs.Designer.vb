@@ -284,7 +284,7 @@ Partial Class Form1
         Me.ToolStrip1.BackgroundImage = CType(resources.GetObject("ToolStrip1.BackgroundImage"), System.Drawing.Image)
         Me.ToolStrip1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButtonNeu, Me.ToolStripButtonSpeichern, Me.Berechnen, Me.p, Me.ToolStripExcel, Me.Export})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButtonNeu, Me.ToolStripButtonSpeichern, Me.Berechnen, Me.ToolStripButtonDrucken, Me.ToolStripExcel, Me.Export})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(953, 27)
@@ -316,15 +316,15 @@ Partial Class Form1
         Me.Berechnen.Name = "Berechnen"
         Me.Berechnen.Size = New System.Drawing.Size(82, 24)
         Me.Berechnen.Text = "Berechnen"
-        Me.p.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.p.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.p.Image = CType(resources.GetObject("p.Image"), System.Drawing.Image)
-        Me.p.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.p.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.p.Margin = New System.Windows.Forms.Padding(10, 1, 0, 2)
-        Me.p.Name = "p"
-        Me.p.Size = New System.Drawing.Size(70, 24)
-        Me.p.Text = "Drucken"
+        Me.ToolStripButtonDrucken.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripButtonDrucken.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ToolStripButtonDrucken.Image = CType(resources.GetObject("ToolStripButtonDrucken.Image"), System.Drawing.Image)
+        Me.ToolStripButtonDrucken.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.ToolStripButtonDrucken.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButtonDrucken.Margin = New System.Windows.Forms.Padding(10, 1, 0, 2)
+        Me.ToolStripButtonDrucken.Name = "ToolStripButtonDrucken"
+        Me.ToolStripButtonDrucken.Size = New System.Drawing.Size(70, 24)
+        Me.ToolStripButtonDrucken.Text = "Drucken"
         Me.ToolStripExcel.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.ToolStripExcel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ToolStripExcel.Image = CType(resources.GetObject("ToolStripExcel.Image"), System.Drawing.Image)

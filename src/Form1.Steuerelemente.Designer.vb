@@ -11,7 +11,7 @@ Partial Class Form1
     Friend WithEvents ToolStripButtonNeu As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButtonSpeichern As System.Windows.Forms.ToolStripButton
     Friend WithEvents Berechnen As System.Windows.Forms.ToolStripButton
-    Friend WithEvents p As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonDrucken As System.Windows.Forms.ToolStripButton
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NeuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

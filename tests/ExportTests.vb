@@ -12,7 +12,7 @@ Public Class ExportTests
             Answering(Sub(dialog)
                           preview = dialog
                           dialog.Close()
-                      End Sub, Sub() form.p.PerformClick())
+                      End Sub, Sub() form.ToolStripButtonDrucken.PerformClick())
             Assert.Same(form.fg.PrintParameters.PrintPreviewDialog, preview)
             Assert.Equal("Gewerbesteuerrechner", preview.Text)
 
