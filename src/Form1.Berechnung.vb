@@ -9,36 +9,36 @@ Partial Public Class Form1
         Dim zvenachGewst As Double
         Dim FreibetragGewerbesteuer As Single
         Try
-            Dim Spendensumme, Spenden, Vorgegebenerfußwaagerechterdiff As Double
+            Dim Spendensumme, Spenden, Stiftungszuwendungen As Double
 
 
-            Dim NutzbarerGewerbeverlutvortrag As Double = 0
+            Dim abzugsfähigeSpenden As Double = 0
             Dim rowStart As Integer
-            Dim Begrenzung As Double
+            Dim gemeinnützigeSpenden As Double
 
-            Dim begrenzungA As Integer
-            Dim spenden200910 As Double
+            Dim Zeile As Integer
+            Dim umsatzLohnHöchstbetrag As Double
             Dim spendenübertragbar As Double
             Dim gewöhnlicheSpendenbegrenzung As Double
-            Dim NichtAbzugsfähigeSpenden As Double
+            Dim abzugsfähigerSpendenrest As Double
             Dim freiGewerbeertrag As Double
             Dim ZwischenwertGewerbesteuer As Double
-            Dim SteuermessbetragGewerbesteuer As Double
+            Dim abgerundeterGewerbeertrag As Double
             Dim s As Integer
-            Dim zahlen1 As Double
+            Dim GewerbesteuerGemeinde As Double
 
 
             Spenden = K9.Value
-            Begrenzung = K10.Value
-            Vorgegebenerfußwaagerechterdiff = K11.Value
+            gemeinnützigeSpenden = K10.Value
+            Stiftungszuwendungen = K11.Value
             freiGewerbeertrag = 0
             spendenübertragbar = 0
             zvenachGewst = 0
-            spenden200910 = 0
+            umsatzLohnHöchstbetrag = 0
             Spendensumme = 0
-            zahlen1 = 0
-            ' begrenzungA is the cursor for the next grid row.
-            begrenzungA = 2
+            GewerbesteuerGemeinde = 0
+            ' Zeile is the cursor for the next grid row.
+            Zeile = 2
             Combo1.Select()
 
             fg.Clear()
@@ -53,67 +53,67 @@ Partial Public Class Form1
                 fg.Cols(1).Width = 250
 
 
-                fg.Item(begrenzungA, 1) = "vorläufiger Jahresüberschuss"
-                fg.Item(begrenzungA, 2) = Jahresüberschuss.Value
-                begrenzungA = begrenzungA + 1
-                hi5 = 0
+                fg.Item(Zeile, 1) = "vorläufiger Jahresüberschuss"
+                fg.Item(Zeile, 2) = Jahresüberschuss.Value
+                Zeile = Zeile + 1
+                Gewerbesteueraufwand = 0
                 'Gewerbesteuer
                 If Val(Combo1.Text) < 2008 And combo3.SelectedIndex = 1 Then
-                    hi5 = GewSt1.Value
+                    Gewerbesteueraufwand = GewSt1.Value
                 ElseIf Val(Combo1.Text) >= 2008 And combo3.SelectedIndex = 1 Then
-                    hi5 = GewSt1.Value + Gewst5.Value
+                    Gewerbesteueraufwand = GewSt1.Value + Gewst5.Value
                 ElseIf Val(Combo1.Text) < 2008 And combo3.SelectedIndex = 0 Then
-                    hi5 = GewSt1.Value + GewSt3.Value
+                    Gewerbesteueraufwand = GewSt1.Value + GewSt3.Value
                 ElseIf Val(Combo1.Text) >= 2008 And combo3.SelectedIndex = 0 Then
-                    hi5 = GewSt1.Value + GewSt3.Value + Gewst5.Value
+                    Gewerbesteueraufwand = GewSt1.Value + GewSt3.Value + Gewst5.Value
                 End If
 
-                fg.Item(begrenzungA, 1) = "+ Gewerbesteueraufwand"
-                fg.Item(begrenzungA, 2) = hi5
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "+ Körperschaftsteueraufwand"
-                fg.Item(begrenzungA, 2) = Köst.Value
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "+ Solidaritätszuschlag"
-                fg.Item(begrenzungA, 2) = Soli.Value
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "+ nicht abzugsfähige Betriebsausgaben"
-                fg.Item(begrenzungA, 2) = nabzBA.Value
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "./. steuerfreie Einnahmen"
-                fg.Item(begrenzungA, 2) = stfrE.Value
+                fg.Item(Zeile, 1) = "+ Gewerbesteueraufwand"
+                fg.Item(Zeile, 2) = Gewerbesteueraufwand
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "+ Körperschaftsteueraufwand"
+                fg.Item(Zeile, 2) = Köst.Value
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "+ Solidaritätszuschlag"
+                fg.Item(Zeile, 2) = Soli.Value
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "+ nicht abzugsfähige Betriebsausgaben"
+                fg.Item(Zeile, 2) = nabzBA.Value
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "./. steuerfreie Einnahmen"
+                fg.Item(Zeile, 2) = stfrE.Value
                 ' stfrE is entered as a positive amount and subtracted here. The grid row shows it
                 ' unsigned after "./.".
-                hi6 = Köst.Value + Soli.Value + nabzBA.Value - stfrE.Value
+                übrigeKorrekturen = Köst.Value + Soli.Value + nabzBA.Value - stfrE.Value
 
                 ' Example: 100000 + 10000 trade tax + 15000 + 825 + 2000 - 1000 = 126825.
-                zvevorGewst = Jahresüberschuss.Value + hi5 + hi6
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "Gewinn  vor Gewerbesteuer"
-                fg.Item(begrenzungA, 2) = zvevorGewst
+                zvevorGewst = Jahresüberschuss.Value + Gewerbesteueraufwand + übrigeKorrekturen
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "Gewinn  vor Gewerbesteuer"
+                fg.Item(Zeile, 2) = zvevorGewst
                 ' Skips a row to leave a blank line before the trade-income section.
-                begrenzungA = begrenzungA + 2
-                fg.Item(begrenzungA, 1) = "+ Gewerbeertrag aus Organschaft"
-                fg.Item(begrenzungA, 2) = GewertragOrganschaft.Value
-                begrenzungA = begrenzungA + 1
+                Zeile = Zeile + 2
+                fg.Item(Zeile, 1) = "+ Gewerbeertrag aus Organschaft"
+                fg.Item(Zeile, 2) = GewertragOrganschaft.Value
+                Zeile = Zeile + 1
                 ' This row is filled again after the loop.
-                rowStart = begrenzungA
-                fg.Item(begrenzungA, 1) = "./. Nutzbarer Gewerbesteuerlicher Verlustvortrag"
-                fg.Item(begrenzungA, 2) = GewVerlustvortrag.Value
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "+ Hinzurechnungen"
-                fg.Item(begrenzungA, 2) = HinzuI.Value + HinzuII.Value
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "./. Kürzungen (ohne Spenden)"
-                fg.Item(begrenzungA, 2) = Kürzung.Value
+                rowStart = Zeile
+                fg.Item(Zeile, 1) = "./. Nutzbarer Gewerbesteuerlicher Verlustvortrag"
+                fg.Item(Zeile, 2) = GewVerlustvortrag.Value
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "+ Hinzurechnungen"
+                fg.Item(Zeile, 2) = HinzuI.Value + HinzuII.Value
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "./. Kürzungen (ohne Spenden)"
+                fg.Item(Zeile, 2) = Kürzung.Value
 
                 ' From 2007 the K11 amount is capped at 20450. Before 2007 the raw K11 value is
                 ' used.
                 If Val(Combo1.Text) >= 2007 Then
                     If (K11.Value) > (20450) Then
-                        Vorgegebenerfußwaagerechterdiff = 20450
+                        Stiftungszuwendungen = 20450
                     Else
-                        Vorgegebenerfußwaagerechterdiff = K11.Value
+                        Stiftungszuwendungen = K11.Value
                     End If
                 End If
                 Gewerbesteuer = 0
@@ -128,12 +128,12 @@ Partial Public Class Form1
                     If Val(Combo1.Text) < 2007 Then
                         'if viz is 2006 and before
                         gewöhnlicheSpendenbegrenzung = 0
-                        NichtAbzugsfähigeSpenden = 0
+                        abzugsfähigerSpendenrest = 0
                         spendenübertragbar = 0
 
                         ' Subtracts the deduction from the previous pass. GewVerlustvortrag is
                         ' added back on the next line, so GewinnvorGewerbesteuer excludes it.
-                        freiGewerbeertrag = zvevorGewst + GewertragOrganschaft.Value - GewVerlustvortrag.Value + HinzuI.Value + HinzuII.Value - Kürzung.Value - NutzbarerGewerbeverlutvortrag
+                        freiGewerbeertrag = zvevorGewst + GewertragOrganschaft.Value - GewVerlustvortrag.Value + HinzuI.Value + HinzuII.Value - Kürzung.Value - abzugsfähigeSpenden
 
                         GewinnvorGewerbesteuer = freiGewerbeertrag + GewVerlustvortrag.Value
                         Gewsteuer1.Gewsteuer(Val(Combo1.Text), 1, GewinnvorGewerbesteuer, Hebesatz.Text, combo2.SelectedIndex + 1, Gewerbesteuer, GewVerlustvortrag.Value, Gewmeßbetrag, 0, combo4.SelectedIndex, combo3.SelectedIndex, nutzbarergewverlustvortrag)
@@ -142,118 +142,118 @@ Partial Public Class Form1
 
                         'zu hohen sonderausgabenabzug berichtigen
 
-                        If gewöhnlicheSpendenbegrenzung > (Begrenzung + Spenden) Then
-                            gewöhnlicheSpendenbegrenzung = Begrenzung + Spenden
+                        If gewöhnlicheSpendenbegrenzung > (gemeinnützigeSpenden + Spenden) Then
+                            gewöhnlicheSpendenbegrenzung = gemeinnützigeSpenden + Spenden
                         End If
 
                         'Abzugsfähiger festbetrag
 
-                        spendenübertragbar = Begrenzung + Spenden - gewöhnlicheSpendenbegrenzung
+                        spendenübertragbar = gemeinnützigeSpenden + Spenden - gewöhnlicheSpendenbegrenzung
 
                         If spendenübertragbar > Spenden Then
                             spendenübertragbar = Spenden
                         End If
 
                         'abzugsfähiger Spendenrest
-                        NichtAbzugsfähigeSpenden = gewöhnlicheSpendenbegrenzung
-                        If NichtAbzugsfähigeSpenden > spendenübertragbar Then
-                            NichtAbzugsfähigeSpenden = spendenübertragbar
+                        abzugsfähigerSpendenrest = gewöhnlicheSpendenbegrenzung
+                        If abzugsfähigerSpendenrest > spendenübertragbar Then
+                            abzugsfähigerSpendenrest = spendenübertragbar
                         End If
 
-                        ' The pre-2007 result is min(5% base, Begrenzung + Spenden) plus min of
-                        ' that and the transferable part. For example, a base of 100000 gives
-                        ' 5000; with Begrenzung 2000 and Spenden 6000, the transferable part is
-                        ' 3000, so the sum is 8000.
-                        NutzbarerGewerbeverlutvortrag = gewöhnlicheSpendenbegrenzung + NichtAbzugsfähigeSpenden
-                        Spendensumme = (Spenden + Begrenzung)
+                        ' The pre-2007 result is min(5% base, gemeinnützigeSpenden + Spenden) plus
+                        ' min of that and the transferable part. For example, a base of 100000
+                        ' gives 5000; with gemeinnützigeSpenden 2000 and Spenden 6000, the
+                        ' transferable part is 3000, so the sum is 8000.
+                        abzugsfähigeSpenden = gewöhnlicheSpendenbegrenzung + abzugsfähigerSpendenrest
+                        Spendensumme = (Spenden + gemeinnützigeSpenden)
 
                         ' Alternative limit of 0.2% of wages plus turnover, capped at Spenden +
-                        ' Begrenzung. The larger of the two limits wins.
-                        spenden200910 = ((0.002) * (Löhne.Value + Umsatz.Value))
-                        If spenden200910 > Spendensumme Then
-                            spenden200910 = Spendensumme
+                        ' gemeinnützigeSpenden. The larger of the two limits wins.
+                        umsatzLohnHöchstbetrag = ((0.002) * (Löhne.Value + Umsatz.Value))
+                        If umsatzLohnHöchstbetrag > Spendensumme Then
+                            umsatzLohnHöchstbetrag = Spendensumme
                         End If 'Besonderheit dieser Variablen
 
 
-                        If spenden200910 > NutzbarerGewerbeverlutvortrag Then
-                            NutzbarerGewerbeverlutvortrag = spenden200910
+                        If umsatzLohnHöchstbetrag > abzugsfähigeSpenden Then
+                            abzugsfähigeSpenden = umsatzLohnHöchstbetrag
                         End If
 
 
                         ' The K11 amount is added after the comparisons and the total is truncated
                         ' with Int. Int rounds toward negative infinity, so -1.5 becomes -2.
-                        NutzbarerGewerbeverlutvortrag = Int(NutzbarerGewerbeverlutvortrag + Vorgegebenerfußwaagerechterdiff)
+                        abzugsfähigeSpenden = Int(abzugsfähigeSpenden + Stiftungszuwendungen)
 
                     ElseIf Val(Combo1.Text) = 2007 Then
                         gewöhnlicheSpendenbegrenzung = 0
-                        NichtAbzugsfähigeSpenden = 0
+                        abzugsfähigerSpendenrest = 0
                         spendenübertragbar = 0
-                        freiGewerbeertrag = zvevorGewst + GewertragOrganschaft.Value - GewVerlustvortrag.Value + HinzuI.Value + HinzuII.Value - Kürzung.Value - NutzbarerGewerbeverlutvortrag
+                        freiGewerbeertrag = zvevorGewst + GewertragOrganschaft.Value - GewVerlustvortrag.Value + HinzuI.Value + HinzuII.Value - Kürzung.Value - abzugsfähigeSpenden
                         GewinnvorGewerbesteuer = freiGewerbeertrag + GewVerlustvortrag.Value
                         Gewsteuer1.Gewsteuer(Val(Combo1.Text), 1, GewinnvorGewerbesteuer, Hebesatz.Text, combo2.SelectedIndex + 1, Gewerbesteuer, GewVerlustvortrag.Value, Gewmeßbetrag, 0, combo4.SelectedIndex, combo3.SelectedIndex, nutzbarergewverlustvortrag)
                         zvenachGewst = zvevorGewst - Gewerbesteuer + H9E.Value
-                        ' 20% of the base, capped at Begrenzung + Spenden + K11 and then truncated
-                        ' with Int. A base of 50000 gives 10000.
-                        NutzbarerGewerbeverlutvortrag = (0.2) * zvenachGewst
+                        ' 20% of the base, capped at gemeinnützigeSpenden + Spenden + K11 and then
+                        ' truncated with Int. A base of 50000 gives 10000.
+                        abzugsfähigeSpenden = (0.2) * zvenachGewst
 
-                        If NutzbarerGewerbeverlutvortrag > Begrenzung + Spenden + Vorgegebenerfußwaagerechterdiff Then
-                            NutzbarerGewerbeverlutvortrag = Int(Begrenzung + Spenden + Vorgegebenerfußwaagerechterdiff)
+                        If abzugsfähigeSpenden > gemeinnützigeSpenden + Spenden + Stiftungszuwendungen Then
+                            abzugsfähigeSpenden = Int(gemeinnützigeSpenden + Spenden + Stiftungszuwendungen)
                         End If
-                        spenden200910 = (0.004) * (Löhne.Value + Umsatz.Value)
-                        If spenden200910 > NutzbarerGewerbeverlutvortrag Then
-                            NutzbarerGewerbeverlutvortrag = spenden200910
+                        umsatzLohnHöchstbetrag = (0.004) * (Löhne.Value + Umsatz.Value)
+                        If umsatzLohnHöchstbetrag > abzugsfähigeSpenden Then
+                            abzugsfähigeSpenden = umsatzLohnHöchstbetrag
                         End If
                         ' Repeats the cap because the turnover-and-wages amount above replaces the
-                        ' value without a limit. With Begrenzung + Spenden + K11 at 8000 and 0.4%
-                        ' of 3,000,000 at 12000, the result falls back to 8000.
-                        If NutzbarerGewerbeverlutvortrag > Begrenzung + Spenden + Vorgegebenerfußwaagerechterdiff Then
-                            NutzbarerGewerbeverlutvortrag = Int(Begrenzung + Spenden + Vorgegebenerfußwaagerechterdiff)
+                        ' value without a limit. With gemeinnützigeSpenden + Spenden + K11 at 8000
+                        ' and 0.4% of 3,000,000 at 12000, the result falls back to 8000.
+                        If abzugsfähigeSpenden > gemeinnützigeSpenden + Spenden + Stiftungszuwendungen Then
+                            abzugsfähigeSpenden = Int(gemeinnützigeSpenden + Spenden + Stiftungszuwendungen)
                         End If
                     ElseIf Val(Combo1.Text) > 2007 Then
 
                         gewöhnlicheSpendenbegrenzung = 0
-                        NichtAbzugsfähigeSpenden = 0
+                        abzugsfähigerSpendenrest = 0
                         spendenübertragbar = 0
-                        freiGewerbeertrag = zvevorGewst + GewertragOrganschaft.Value - GewVerlustvortrag.Value + HinzuI.Value + HinzuII.Value - Kürzung.Value - NutzbarerGewerbeverlutvortrag
+                        freiGewerbeertrag = zvevorGewst + GewertragOrganschaft.Value - GewVerlustvortrag.Value + HinzuI.Value + HinzuII.Value - Kürzung.Value - abzugsfähigeSpenden
                         GewinnvorGewerbesteuer = freiGewerbeertrag + GewVerlustvortrag.Value
                         Gewsteuer1.Gewsteuer(Val(Combo1.Text), 1, GewinnvorGewerbesteuer, Hebesatz.Text, combo2.SelectedIndex + 1, Gewerbesteuer, GewVerlustvortrag.Value, Gewmeßbetrag, 0, combo4.SelectedIndex, combo3.SelectedIndex, nutzbarergewverlustvortrag)
                         ' From 2008 the base does not subtract Gewerbesteuer, so within a pass the
                         ' deduction no longer depends on the tax just computed.
                         zvenachGewst = zvevorGewst + H9E.Value
-                        NutzbarerGewerbeverlutvortrag = (0.2) * zvenachGewst
+                        abzugsfähigeSpenden = (0.2) * zvenachGewst
 
 
-                        If NutzbarerGewerbeverlutvortrag > Begrenzung + Spenden + Vorgegebenerfußwaagerechterdiff Then
-                            NutzbarerGewerbeverlutvortrag = Int(Begrenzung + Spenden + Vorgegebenerfußwaagerechterdiff)
+                        If abzugsfähigeSpenden > gemeinnützigeSpenden + Spenden + Stiftungszuwendungen Then
+                            abzugsfähigeSpenden = Int(gemeinnützigeSpenden + Spenden + Stiftungszuwendungen)
                         End If
-                        spenden200910 = (0.004) * (Löhne.Value + Umsatz.Value)
+                        umsatzLohnHöchstbetrag = (0.004) * (Löhne.Value + Umsatz.Value)
 
-                        If spenden200910 > NutzbarerGewerbeverlutvortrag Then
-                            NutzbarerGewerbeverlutvortrag = spenden200910
+                        If umsatzLohnHöchstbetrag > abzugsfähigeSpenden Then
+                            abzugsfähigeSpenden = umsatzLohnHöchstbetrag
                         End If
-                        If NutzbarerGewerbeverlutvortrag > Begrenzung + Spenden + Vorgegebenerfußwaagerechterdiff Then
-                            NutzbarerGewerbeverlutvortrag = Int(Begrenzung + Spenden + Vorgegebenerfußwaagerechterdiff)
+                        If abzugsfähigeSpenden > gemeinnützigeSpenden + Spenden + Stiftungszuwendungen Then
+                            abzugsfähigeSpenden = Int(gemeinnützigeSpenden + Spenden + Stiftungszuwendungen)
                         End If
                     End If
 
                 Next
-                abzSpenden.Value = NutzbarerGewerbeverlutvortrag
+                abzSpenden.Value = abzugsfähigeSpenden
                 ' Overwrites the raw GewVerlustvortrag shown in this row with the field
                 ' nutzbarergewverlustvortrag as it stands after the last pass. That same field,
                 ' not GewVerlustvortrag, is subtracted in the provisional trade income below.
                 fg.Item(rowStart, 2) = nutzbarergewverlustvortrag
 
 
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "./. Kürzungen (Spenden)"
-                fg.Item(begrenzungA, 2) = abzSpenden.Value
-                begrenzungA = begrenzungA + 1
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "./. Kürzungen (Spenden)"
+                fg.Item(Zeile, 2) = abzSpenden.Value
+                Zeile = Zeile + 1
 
-                fg.Item(begrenzungA, 1) = "vorläufiger Gewerbeertrag"
+                fg.Item(Zeile, 1) = "vorläufiger Gewerbeertrag"
                 Dim vorläufigerGewerbeertrag As Double
 
-                vorläufigerGewerbeertrag = zvevorGewst + GewertragOrganschaft.Value - nutzbarergewverlustvortrag + HinzuI.Value + HinzuII.Value - Kürzung.Value - NutzbarerGewerbeverlutvortrag
-                fg.Item(begrenzungA, 2) = vorläufigerGewerbeertrag
+                vorläufigerGewerbeertrag = zvevorGewst + GewertragOrganschaft.Value - nutzbarergewverlustvortrag + HinzuI.Value + HinzuII.Value - Kürzung.Value - abzugsfähigeSpenden
+                fg.Item(Zeile, 2) = vorläufigerGewerbeertrag
 
                 ' combo2 indexes other than 0 and 1 leave the allowance at 0. It starts at 0
                 ' because it is a local variable.
@@ -263,49 +263,49 @@ Partial Public Class Form1
                     FreibetragGewerbesteuer = 24500
                 End If
 
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "Freibetrag"
-                fg.Item(begrenzungA, 2) = FreibetragGewerbesteuer
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "Freibetrag"
+                fg.Item(Zeile, 2) = FreibetragGewerbesteuer
 
-                begrenzungA = begrenzungA + 1
+                Zeile = Zeile + 1
                 ZwischenwertGewerbesteuer = vorläufigerGewerbeertrag - FreibetragGewerbesteuer
                 ' A negative intermediate value is clamped to 0.
                 If ZwischenwertGewerbesteuer < 0 Then
                     ZwischenwertGewerbesteuer = 0
                 End If
-                fg.Item(begrenzungA, 1) = "Zwischenwert"
-                fg.Item(begrenzungA, 2) = ZwischenwertGewerbesteuer
+                fg.Item(Zeile, 1) = "Zwischenwert"
+                fg.Item(Zeile, 2) = ZwischenwertGewerbesteuer
 
-                begrenzungA = begrenzungA + 1
+                Zeile = Zeile + 1
                 ' Rounds down to a multiple of 100, so 12345.67 becomes 12300. This value is only
                 ' displayed. The Messbetrag row and the municipality split use Gewmeßbetrag.
-                SteuermessbetragGewerbesteuer = 100 * Int(ZwischenwertGewerbesteuer / 100)
-                fg.Item(begrenzungA, 1) = "Abrundung auf 100 €"
-                fg.Item(begrenzungA, 2) = SteuermessbetragGewerbesteuer
+                abgerundeterGewerbeertrag = 100 * Int(ZwischenwertGewerbesteuer / 100)
+                fg.Item(Zeile, 1) = "Abrundung auf 100 €"
+                fg.Item(Zeile, 2) = abgerundeterGewerbeertrag
 
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "Messbetrag"
-                fg.Item(begrenzungA, 2) = Gewmeßbetrag
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "Hebesatz"
-                fg.Item(begrenzungA, 2) = Hebesatz.Value
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "Messbetrag"
+                fg.Item(Zeile, 2) = Gewmeßbetrag
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "Hebesatz"
+                fg.Item(Zeile, 2) = Hebesatz.Value
 
-                begrenzungA = begrenzungA + 1
+                Zeile = Zeile + 1
                 If combo4.SelectedIndex = 0 Then
-                    fg.Item(begrenzungA, 1) = "Gewerbesteuer"
+                    fg.Item(Zeile, 1) = "Gewerbesteuer"
                 Else
-                    fg.Item(begrenzungA, 1) = "Gewerbesteuer 5/6 - Methode"
+                    fg.Item(Zeile, 1) = "Gewerbesteuer 5/6 - Methode"
                 End If
 
-                fg.Item(begrenzungA, 2) = Gewerbesteuer
+                fg.Item(Zeile, 2) = Gewerbesteuer
 
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "./. Vorauszahlungen"
-                fg.Item(begrenzungA, 2) = GewSt0.Value
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "./. Vorauszahlungen"
+                fg.Item(Zeile, 2) = GewSt0.Value
 
-                begrenzungA = begrenzungA + 1
-                fg.Item(begrenzungA, 1) = "Abschlusszahlung"
-                fg.Item(begrenzungA, 2) = Gewerbesteuer - GewSt0.Value
+                Zeile = Zeile + 1
+                fg.Item(Zeile, 1) = "Abschlusszahlung"
+                fg.Item(Zeile, 2) = Gewerbesteuer - GewSt0.Value
 
                 ' A municipality row is added only when its rate is above 0, so the rows stay
                 ' consecutive without gaps.
@@ -313,40 +313,40 @@ Partial Public Class Form1
                     ' Rate in percent times the base amount times the share in percent. For
                     ' example, 400 / 100 * 3500 * 60 / 100 = 8400. The shares are not checked to
                     ' sum to 100.
-                    zahlen1 = HS1.Value / 100 * Gewmeßbetrag * Proz1.Value / 100
-                    begrenzungA = begrenzungA + 1
-                    fg.Item(begrenzungA, 1) = "Gewerbesteuer Gemeinde 1:"
-                    fg.Item(begrenzungA, 2) = zahlen1
+                    GewerbesteuerGemeinde = HS1.Value / 100 * Gewmeßbetrag * Proz1.Value / 100
+                    Zeile = Zeile + 1
+                    fg.Item(Zeile, 1) = "Gewerbesteuer Gemeinde 1:"
+                    fg.Item(Zeile, 2) = GewerbesteuerGemeinde
                 End If
                 If HS2.Value > 0 Then
-                    zahlen1 = HS2.Value / 100 * Gewmeßbetrag * Proz2.Value / 100
-                    begrenzungA = begrenzungA + 1
-                    fg.Item(begrenzungA, 1) = "Gewerbesteuer Gemeinde 2:"
-                    fg.Item(begrenzungA, 2) = zahlen1
+                    GewerbesteuerGemeinde = HS2.Value / 100 * Gewmeßbetrag * Proz2.Value / 100
+                    Zeile = Zeile + 1
+                    fg.Item(Zeile, 1) = "Gewerbesteuer Gemeinde 2:"
+                    fg.Item(Zeile, 2) = GewerbesteuerGemeinde
                 End If
                 If HS3.Value > 0 Then
-                    zahlen1 = HS3.Value / 100 * Gewmeßbetrag * Proz3.Value / 100
-                    begrenzungA = begrenzungA + 1
-                    fg.Item(begrenzungA, 1) = "Gewerbesteuer Gemeinde 3:"
-                    fg.Item(begrenzungA, 2) = zahlen1
+                    GewerbesteuerGemeinde = HS3.Value / 100 * Gewmeßbetrag * Proz3.Value / 100
+                    Zeile = Zeile + 1
+                    fg.Item(Zeile, 1) = "Gewerbesteuer Gemeinde 3:"
+                    fg.Item(Zeile, 2) = GewerbesteuerGemeinde
                 End If
                 If HS4.Value > 0 Then
-                    zahlen1 = HS4.Value / 100 * Gewmeßbetrag * Proz4.Value / 100
-                    begrenzungA = begrenzungA + 1
-                    fg.Item(begrenzungA, 1) = "Gewerbesteuer Gemeinde 4:"
-                    fg.Item(begrenzungA, 2) = zahlen1
+                    GewerbesteuerGemeinde = HS4.Value / 100 * Gewmeßbetrag * Proz4.Value / 100
+                    Zeile = Zeile + 1
+                    fg.Item(Zeile, 1) = "Gewerbesteuer Gemeinde 4:"
+                    fg.Item(Zeile, 2) = GewerbesteuerGemeinde
                 End If
                 If HS5.Value > 0 Then
-                    zahlen1 = HS5.Value / 100 * Gewmeßbetrag * Proz5.Value / 100
-                    begrenzungA = begrenzungA + 1
-                    fg.Item(begrenzungA, 1) = "Gewerbesteuer Gemeinde 5:"
-                    fg.Item(begrenzungA, 2) = zahlen1
+                    GewerbesteuerGemeinde = HS5.Value / 100 * Gewmeßbetrag * Proz5.Value / 100
+                    Zeile = Zeile + 1
+                    fg.Item(Zeile, 1) = "Gewerbesteuer Gemeinde 5:"
+                    fg.Item(Zeile, 2) = GewerbesteuerGemeinde
                 End If
                 fg.Cols(2).Format = "###,##0.00"
 
 
                 ' Trims the grid to one empty row after the last written row.
-                fg.Rows.Count = begrenzungA + 2
+                fg.Rows.Count = Zeile + 2
             End With
 
 
@@ -400,9 +400,6 @@ Partial Public Class Form1
             psettings.Margins.Left = 50
             psettings.Margins.Bottom = 180
             psettings.Landscape = False
-            ' Only the local reference is cleared. The margins set above stay on the document's
-            ' default page settings.
-            psettings = Nothing
 
             Kopfzeile = docname
 

@@ -164,8 +164,8 @@ Partial Public Class Form1
     ''' sure it was set for the current case.
     ''' </summary>
     Dim Einkommen As Double
-    Dim hi5 As Double
-    Dim hi6 As Double
+    Dim Gewerbesteueraufwand As Double
+    Dim übrigeKorrekturen As Double
     Dim zvevorGewst As Double
     Dim hinzurech1 As Double
     Dim hinzurech2 As Double
