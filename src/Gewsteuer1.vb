@@ -12,20 +12,19 @@ Module Gewsteuer1
        'Verlust Meßbetrag Gewerbsteuer vor Abzug Gewerbsteuer, Meßbetrag
        'Nach Abzug, Meßbetrag, Steuer
        Dim i As Integer
-       Dim letztkolbetrag(10)
-       Dim a, b, VerlustVormAb, einkWert
-       Dim Gewvnav(10), MeßbKol(10)
-       VerlustVormAb = Val(Einko)
+       Dim MeßbetragJeDurchlauf(10)
+       Dim Hebesatz, EinkommenVorAbzug, einkWert
+       Dim GewerbsteuerJeDurchlauf(10), GewerbeertragJeDurchlauf(10)
+       EinkommenVorAbzug = Val(Einko)
        Gewerbsteuer = 0
-       a = Val(Str$(HSatz))
+       Hebesatz = Val(Str$(HSatz))
        ' Before 2008 with method 0 and EÜR 0, the tax is subtracted from its own base, so the
        ' result is approached over up to 10 passes. Otherwise there is one pass.
        If Berechnungsmethode = 0 And EÜR = 0 And Veranljahr < 2008 Then
            i = 10
        Else : i = 1
-       End If: b = 1
+       End If
        Gewverlustvortrag = Val(Str$(Gewverlustvortrag))
-       einkWert = Val(Einko)
        For j = 1 To i
            ' Each pass starts again from the raw income minus the tax of the previous pass.
            einkWert = Val(Einko) - Gewerbsteuer
@@ -37,13 +36,13 @@ Module Gewsteuer1
                ' A loss is fully usable up to 1,000,000. Above that, only 60 % of the income
                ' beyond 1,000,000 counts. Income 3,000,000 and loss 5,000,000: 1,000,000 + 0.6 ×
                ' 2,000,000 = 2,200,000.
-               Dim a1, b1, C1
-               a1 = einkWert - 1000000
-               b1 = 0.6 * a1
-               C1 = Gewverlustvortrag - 1000000
-               If b1 < C1 Then
-                   Nutzbarerverlustvortrag = 1000000 + b1
-               Else : Nutzbarerverlustvortrag = 1000000 + C1
+               Dim EinkommenÜberMillion, NutzbarÜberMillion, VerlustÜberMillion
+               EinkommenÜberMillion = einkWert - 1000000
+               NutzbarÜberMillion = 0.6 * EinkommenÜberMillion
+               VerlustÜberMillion = Gewverlustvortrag - 1000000
+               If NutzbarÜberMillion < VerlustÜberMillion Then
+                   Nutzbarerverlustvortrag = 1000000 + NutzbarÜberMillion
+               Else : Nutzbarerverlustvortrag = 1000000 + VerlustÜberMillion
                End If
            End If
            einkWert = einkWert - Nutzbarerverlustvortrag
@@ -85,19 +84,18 @@ Module Gewsteuer1
                If Meßbetrag < 0 Then Meßbetrag = 0
                ' Tax is Meßbetrag times Hebesatz percent: 2642.5 at 400 gives 10570, before
                ' rounding.
-               Gewerbsteuer = (Meßbetrag * a) / 100
+               Gewerbsteuer = (Meßbetrag * Hebesatz) / 100
                If Gewerbsteuer < 0 Then Gewerbsteuer = 0
                runden(Gewerbsteuer, 0)
                Gewerbeertrag = einkWert
                GoTo ende
            End If
-           ' b is always 1 here, so the division changes nothing.
-           Gewerbsteuer = ((Meßbetrag * a) / 100) / b
+           Gewerbsteuer = (Meßbetrag * Hebesatz) / 100
 
            ' Both year branches apply the same 5/6 factor: 6000 becomes 5000.
            If Berechnungsmethode = 1 Then
                'ab 1996 gibt es eine Anrechnung
-               If Val(Str$(Veranljahr)) >= 1996 Then
+               If Veranljahr >= 1996 Then
                    'Anrechungshebesatz ist eigentlich interessant
                    ' wenn Hebesatz im Laden > 200dann 20hefach Gewerbesteuermeßbetrag, wenn das Darüber ist 130 % Einkommensteuer anrechnen
                    Gewerbsteuer = Gewerbsteuer * 5 / 6
@@ -107,26 +105,26 @@ Module Gewsteuer1
            End If
            runden(Gewerbsteuer, 0)
            If Gewerbsteuer < 0 Then Gewerbsteuer = 0
-           Gewvnav(j) = Gewerbsteuer
-           letztkolbetrag(j) = Meßbetrag
+           GewerbsteuerJeDurchlauf(j) = Gewerbsteuer
+           MeßbetragJeDurchlauf(j) = Meßbetrag
            Gewerbeertrag = einkWert
-           MeßbKol(j) = einkWert
+           GewerbeertragJeDurchlauf(j) = einkWert
            ' If this pass repeats the result of two passes back, the values oscillate, and the
            ' previous pass is taken as the result.
            If j >= 3 Then
-               If Math.Abs(Gewerbsteuer) = Math.Abs(Gewvnav(j - 2)) Then
-                   Gewerbsteuer = Gewvnav(j - 1)
-                   Meßbetrag = letztkolbetrag(j - 1)
-                   Gewerbeertrag = MeßbKol(j - 1)
+               If Math.Abs(Gewerbsteuer) = Math.Abs(GewerbsteuerJeDurchlauf(j - 2)) Then
+                   Gewerbsteuer = GewerbsteuerJeDurchlauf(j - 1)
+                   Meßbetrag = MeßbetragJeDurchlauf(j - 1)
+                   Gewerbeertrag = GewerbeertragJeDurchlauf(j - 1)
                    GoTo ende
                End If
            End If
        Next j
-ende:  Einko = Str$(VerlustVormAb)
+ende:
        ' Usable loss never exceeds the original income, and is 0 when that income is negative.
        If Nutzbarerverlustvortrag > 0 Then
-           If Nutzbarerverlustvortrag > Val(Str$(VerlustVormAb)) Then Nutzbarerverlustvortrag = Val(Str$(VerlustVormAb))
-           If Val(Str$(VerlustVormAb)) < 0 Then Nutzbarerverlustvortrag = 0
+           If Nutzbarerverlustvortrag > Val(Str$(EinkommenVorAbzug)) Then Nutzbarerverlustvortrag = Val(Str$(EinkommenVorAbzug))
+           If Val(Str$(EinkommenVorAbzug)) < 0 Then Nutzbarerverlustvortrag = 0
        End If
     End Sub
 End Module
