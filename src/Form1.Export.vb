@@ -49,9 +49,9 @@ Partial Public Class Form1
             Me.Cursor = Cursors.WaitCursor
 
             Dim interval As Integer = 40
-            Dim cired As Integer
+            Dim colCount As Integer
 
-            cired = fg.Cols.Count
+            colCount = fg.Cols.Count
             ' zeile counts visible rows starting at 1, so the first "*" falls on the 39th visible
             ' row, then every 40 rows after. A hidden row directly after a mark is marked as well.
             For rw = fg.Rows.Fixed To fg.Rows.Count - 1
@@ -60,9 +60,9 @@ Partial Public Class Form1
             Next
 
             For co = fg.Cols.Fixed To fg.Cols.Count - 1
-                ' co never reaches cired, so only column 0 can get "*", and only when there are no
+                ' co never reaches colCount, so only column 0 can get "*", and only when there are no
                 ' fixed columns.
-                fg.Cols(co).UserData = IIf(co Mod cired = 0, "*", Nothing)
+                fg.Cols(co).UserData = IIf(co Mod colCount = 0, "*", Nothing)
             Next
 
             ' Sets docname, so it has to run before the PDF creator reads it.
@@ -84,7 +84,7 @@ Partial Public Class Form1
             docname = "Gewerbesteuerrechner"
 
             ' "d" gives the short date of the current culture.
-            Fußzeile = Fußtext & Chr(10) + Dateiname & Chr(10) + Format(DateTime.Now, "d")
+            Fußzeile = Fußtext & vbLf + Dateiname & vbLf + Format(DateTime.Now, "d")
 
         Catch ex As System.Exception
             MsgBox("Fehler: " & ex.Message)
@@ -99,7 +99,7 @@ Partial Public Class Form1
             ' Excel page codes: &L and &R pick the footer section, &D the print date, &P/&N page
             ' and page count. This replaces the footer Druckformatierung just built; that call is
             ' still needed for docname.
-            Fußzeile = "&L" & Dateiname & Chr(13) + Fußtext & Chr(13) + "&D&RSeite: &P/&N"
+            Fußzeile = "&L" & Dateiname & vbCr + Fußtext & vbCr + "&D&RSeite: &P/&N"
             Kopfzeile = docname
 
             ExcelExport1.Excel_Export(fg, Excel_Speicherort, False)
