@@ -1,4 +1,4 @@
-' Jobs 10 to 14 and the form's rules, through the program's own window.
+' Beenden, Bearbeiten, Hilfe, the derived figures and the form's rules, through the program's own window.
 Public Class FormRuleTests
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Globalization
 Imports System.Threading
 
-Public Class JobTests
+Public Class MainWindowTests
 
     <Fact>
     Sub StartShowsTheMainWindowWithItsDefaults()
